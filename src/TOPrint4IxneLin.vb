@@ -1,0 +1,3 @@
+Partial Public Class TOPrint4IxneLin
+
+End Class
