@@ -1,6 +1,7 @@
 Imports Fennoren.Shopaid.Interfaces
 Imports Xunit
 
+<Collection("Database")>
 Public Class IxneLinTests
     Private Shared Function PrintTransfer(ByVal FromStore As Integer, ByVal ToStore As Integer, ByVal TransactionDate As Date, ByVal TransactionNumber As Integer) As TOPrint4IxneLin
         Dim Print As ITOPrint = TOPrintFormatFactory.PlugFormat("IxneLin")
