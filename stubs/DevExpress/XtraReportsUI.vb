@@ -23,6 +23,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRControl
         Inherits Component
+        Implements ISupportInitialize
 
         Public Property Name As String
         Public Property Text As String
@@ -43,6 +44,12 @@ Namespace DevExpress.XtraReports.UI
                 Return Controls
             End Get
         End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class XRLabel
@@ -67,7 +74,6 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRTable
         Inherits XRControl
-        Implements ISupportInitialize
         Public ReadOnly Property Rows As New List(Of XRTableRow)
 
         Public Overrides ReadOnly Property Children As IEnumerable(Of XRControl)
@@ -75,12 +81,6 @@ Namespace DevExpress.XtraReports.UI
                 Return Rows
             End Get
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class Band
@@ -110,17 +110,10 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XtraReport
         Inherits Band
-        Implements ISupportInitialize
         Public ReadOnly Property Bands As New List(Of Band)
         Public Property Margins As Printing.Margins
         Public Property Version As String
         Public Property DataSource As Object
         Public Property DataMember As String
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 End Namespace
