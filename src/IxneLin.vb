@@ -46,8 +46,8 @@ Public Class IxneLin
     Dim ToStoreDetails As String
 
     Dim Precision As String
-    Dim Precession4Qty As String
-    Dim S As Store
+    Dim Precision4Qty As String
+    Dim CurStore As Store
 
     Dim TotalTCV As Double
     Dim TotalQuantity As Double
@@ -143,9 +143,9 @@ Public Class IxneLin
                 Con.Open()
             End If
 
-            S = New Store("StoreCode = " & Print_StoreCode, Con)
-            Precision = Helper.GetPrecision4FormatFnc(S.Precision)
-            Precession4Qty = Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
+            CurStore = New Store("StoreCode = " & Print_StoreCode, Con)
+            Precision = Helper.GetPrecision4FormatFnc(CurStore.Precision)
+            Precision4Qty = Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
 
             ParamTable = New Hashtable
             ParamTable.Add("ToDate", Print_TransactionDate)
@@ -154,7 +154,7 @@ Public Class IxneLin
             ParamTable.Add("FromStore", Print_StoreCode)
             ParamTable.Add("ToSeries", Print_TransactionSeries)
 
-            Header = ToPrintHelper.GetTransferOutCopyHeader4Print(Con, ParamTable, Precision, Precession4Qty)
+            Header = ToPrintHelper.GetTransferOutCopyHeader4Print(Con, ParamTable, Precision, Precision4Qty)
             ' The report must exist before the three steps below, since each of them writes into
             ' its cells.
             RptTO = New TOPrint4IxneLin
