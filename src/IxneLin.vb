@@ -5,7 +5,6 @@ Imports Fennoren.Web.Help
 Imports Fennoren.Web.Util4TOPrint
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.Utils
-Imports System.IO
 Imports System.Text
 Imports System.Xml
 
@@ -29,12 +28,10 @@ Public Class IxneLin
     Dim Print_ToStoreCode As Integer
     Dim ParamTable As Hashtable
     Dim Header As String
-    Dim Detail As String
     Dim HeaderXML As XmlDocument
     Dim TOHeaderNode As XmlNode
     Dim StoreAddress As StringBuilder
     Dim ToStoreAddress As StringBuilder
-    Dim SR As StringReader
     Dim DS As DataSet
     Dim RptTO As TOPrint4IxneLin
     Dim CurBrandStoreName As String
