@@ -10,12 +10,12 @@ Partial Public Class ShowTO4IxneLin
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim Put_Out_Copy As Interfaces.ITOPrint = Nothing
+        Dim TransferOutCopy As Interfaces.ITOPrint = Nothing
         Try
             ' The factory picks the print class by this format name.
-            Put_Out_Copy = TOPrintFormatFactory.PlugFormat("IxneLin")
+            TransferOutCopy = TOPrintFormatFactory.PlugFormat("IxneLin")
 
-            With Put_Out_Copy
+            With TransferOutCopy
                 ' These values are fixed in code, so the page always prints the same transfer.
                 .StoreCode = 1
                 .TerminalNumber = 1
@@ -25,8 +25,7 @@ Partial Public Class ShowTO4IxneLin
                 .FilePath = ""
                 .Type = "Transfer Out Copy"
                 .ToStoreCode = 1
-                Dim Report As Object = .CreatePrint
-                rptViewer.Report = CType(Report, XtraReport)
+                rptViewer.Report = CType(.CreatePrint, XtraReport)
             End With
         Catch ex As Exception
             ' On any failure the viewer and toolbar are hidden, and the error is shown as HTML in
